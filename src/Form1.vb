@@ -1,0 +1,30 @@
+Public Class Form1
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Hide first, so the capture window is not in the picture.
+        Me.Hide()
+        Application.DoEvents()
+        Dim area As Rectangle = Screen.PrimaryScreen.Bounds
+        Dim shot As New Bitmap(area.Width, area.Height)
+        Dim g As Graphics = Graphics.FromImage(shot)
+        g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+        g.Dispose()
+        ' The first free number from 1, so an existing file is never overwritten.
+        Dim n As Integer = 1
+        While IO.File.Exists(IO.Path.Combine(Form2.cpath, Form2.txtPrifix.Text & n & ".png"))
+            n += 1
+        End While
+        shot.Save(IO.Path.Combine(Form2.cpath, Form2.txtPrifix.Text & n & ".png"), Imaging.ImageFormat.Png)
+        shot.Dispose()
+        Me.Show()
+    End Sub
+
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' The user's close only hides Form1 and goes back to Form2; Exit closes it for good.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+            Form2.Show()
+        End If
+    End Sub
+End Class
