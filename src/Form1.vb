@@ -10,11 +10,13 @@ Public Class Form1
         g.CopyFromScreen(area.Location, Point.Empty, area.Size)
         g.Dispose()
         ' The first free number from 1, so an existing file is never overwritten.
-        Dim n As Integer = 1
-        While IO.File.Exists(IO.Path.Combine(Form2.cpath, Form2.txtPrifix.Text & n & ".png"))
+        Dim n As Integer = 0
+        Dim file As String
+        Do
             n += 1
-        End While
-        shot.Save(IO.Path.Combine(Form2.cpath, Form2.txtPrifix.Text & n & ".png"), Imaging.ImageFormat.Png)
+            file = IO.Path.Combine(Form2.cpath, Form2.txtPrifix.Text & n & ".png")
+        Loop While IO.File.Exists(file)
+        shot.Save(file, Imaging.ImageFormat.Png)
         shot.Dispose()
         Me.Show()
     End Sub
