@@ -14,7 +14,7 @@ Public Class Form1
         Dim file As String
         Do
             n += 1
-            file = IO.Path.Combine(Form2.cpath, Form2.txtPrifix.Text & n & ".png")
+            file = IO.Path.Combine(Form2.cpath, Form2.txtPrefix.Text & n & ".png")
         Loop While IO.File.Exists(file)
         shot.Save(file, Imaging.ImageFormat.Png)
         shot.Dispose()

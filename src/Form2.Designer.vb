@@ -24,7 +24,7 @@ Partial Class Form2
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
         Me.Label2 = New System.Windows.Forms.Label
-        Me.txtPrifix = New System.Windows.Forms.TextBox
+        Me.txtPrefix = New System.Windows.Forms.TextBox
         Me.Start = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
@@ -42,12 +42,12 @@ Partial Class Form2
         Me.Label2.TabIndex = 4
         Me.Label2.Text = "FileName Prefix:"
         '
-        'txtPrifix
+        'txtPrefix
         '
-        Me.txtPrifix.Location = New System.Drawing.Point(15, 30)
-        Me.txtPrifix.Name = "txtPrifix"
-        Me.txtPrifix.Size = New System.Drawing.Size(222, 20)
-        Me.txtPrifix.TabIndex = 5
+        Me.txtPrefix.Location = New System.Drawing.Point(15, 30)
+        Me.txtPrefix.Name = "txtPrefix"
+        Me.txtPrefix.Size = New System.Drawing.Size(222, 20)
+        Me.txtPrefix.TabIndex = 5
         '
         'Start
         '
@@ -104,7 +104,7 @@ Partial Class Form2
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Start)
-        Me.Controls.Add(Me.txtPrifix)
+        Me.Controls.Add(Me.txtPrefix)
         Me.Controls.Add(Me.Label2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -116,7 +116,7 @@ Partial Class Form2
 
     End Sub
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents txtPrifix As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrefix As System.Windows.Forms.TextBox
     Friend WithEvents Start As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog

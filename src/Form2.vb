@@ -27,7 +27,7 @@ Public Class Form2
         Application.Exit()
     End Sub
 
-    Private Sub txtPrifix_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrifix.TextChanged
+    Private Sub txtPrefix_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrefix.TextChanged
 
     End Sub
 
@@ -45,17 +45,17 @@ Public Class Form2
         ' The quoted dashes are literal, so the culture's date separator never replaces them.
         Dim current As String = Format(DateTime.Now.ToString("yyyy'-'MM'-'dd"), "")
         ' Each click appends again, so two clicks repeat the date; every part ends with "_".
-        txtPrifix.Text = txtPrifix.Text & current & "_"
+        txtPrefix.Text = txtPrefix.Text & current & "_"
 
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Only the user name is upper-cased; the computer name below is appended as returned.
-        txtPrifix.Text = txtPrifix.Text & Environment.UserName.ToUpper & "_"
+        txtPrefix.Text = txtPrefix.Text & Environment.UserName.ToUpper & "_"
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        txtPrifix.Text = txtPrifix.Text & My.Computer.Name.ToString & "_"
+        txtPrefix.Text = txtPrefix.Text & My.Computer.Name.ToString & "_"
 
     End Sub
 End Class

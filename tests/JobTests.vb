@@ -17,13 +17,13 @@ Public Class JobTests
         Using start As New Form2
             start.Show()
             Assert.Equal(Environment.CurrentDirectory, Form2.cpath)
-            start.txtPrifix.Text = "run_"
+            start.txtPrefix.Text = "run_"
             start.Button1.PerformClick()
             start.Button3.PerformClick()
             start.Button4.PerformClick()
             start.Button1.PerformClick()
             Dim today As String = DateTime.Now.ToString("yyyy'-'MM'-'dd")
-            Assert.Equal("run_" & today & "_" & Environment.UserName.ToUpper & "_" & Environment.MachineName & "_" & today & "_", start.txtPrifix.Text)
+            Assert.Equal("run_" & today & "_" & Environment.UserName.ToUpper & "_" & Environment.MachineName & "_" & today & "_", start.txtPrefix.Text)
         End Using
     End Sub
 
@@ -51,7 +51,7 @@ Public Class JobTests
         start.Show()
         Form2.cpath = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
         Directory.CreateDirectory(Form2.cpath)
-        start.txtPrifix.Text = "shot_"
+        start.txtPrefix.Text = "shot_"
         start.Start.PerformClick()
         Dim capture As Form1 = Global.iCap.My.Forms.Form1
         Application.DoEvents()
