@@ -17,7 +17,7 @@ Public Class Form2
         cpath = Environment.CurrentDirectory
     End Sub
 
-    Private Sub Capture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start.Click
+    Private Sub Start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start.Click
         Me.Hide()
         ' Form1 is the default instance, so repeated Starts reuse one window.
         Form1.Show()
