@@ -42,10 +42,8 @@ Public Class Form2
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
 
-        ' The quoted dashes are literal, so the culture's date separator never replaces them.
-        Dim current As String = Format(DateTime.Now.ToString("yyyy'-'MM'-'dd"), "")
         ' Each click appends again, so two clicks repeat the date; every part ends with "_".
-        txtPrefix.Text = txtPrefix.Text & current & "_"
+        txtPrefix.Text = txtPrefix.Text & DateTime.Now.ToString("yyyy-MM-dd") & "_"
 
     End Sub
 
@@ -55,7 +53,7 @@ Public Class Form2
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        txtPrefix.Text = txtPrefix.Text & My.Computer.Name.ToString & "_"
+        txtPrefix.Text = txtPrefix.Text & My.Computer.Name & "_"
 
     End Sub
 End Class
